@@ -1,0 +1,4 @@
+Partial Class CDSP
+    Inherits System.Windows.Forms.Form
+
+End Class
