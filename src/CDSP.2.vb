@@ -27,7 +27,7 @@ Partial Public Class CDSP
     End Sub
 
     ' Removes characters that the command interpreter treats as special.
-    Private Shared Function BatchSafe(ByVal value As String) As String
+    Private Shared Function BatchSafe1(ByVal value As String) As String
         If value Is Nothing Then Return value
         Dim sb As New System.Text.StringBuilder()
         For Each ch As Char In value
@@ -91,9 +91,9 @@ Partial Public Class CDSP
         ' The +dedicated value is 2 when Internet1 is checked and 1 otherwise. Every other
         ' argument on the line is the same in both branches.
         If Internet1.Checked = True Then
-            DedServer1batWriter.WriteLine("CoD2MP_s.exe +dedicated 2 +net_ip " & BatchSafe(IpNumber1.Text) & " +net_port " & BatchSafe(PortNumber1.Text) & " +net_socksport " & BatchSafe(QueryNumber1.Text) & " +exec DedServer1s.cfg")
+            DedServer1batWriter.WriteLine("CoD2MP_s.exe +dedicated 2 +net_ip " & BatchSafe1(IpNumber1.Text) & " +net_port " & BatchSafe1(PortNumber1.Text) & " +net_socksport " & BatchSafe1(QueryNumber1.Text) & " +exec DedServer1s.cfg")
         Else 'Internet is local
-            DedServer1batWriter.WriteLine("CoD2MP_s.exe +dedicated 1 +net_ip " & BatchSafe(IpNumber1.Text) & " +net_port " & BatchSafe(PortNumber1.Text) & " +net_socksport " & BatchSafe(QueryNumber1.Text) & " +exec DedServer1s.cfg")
+            DedServer1batWriter.WriteLine("CoD2MP_s.exe +dedicated 1 +net_ip " & BatchSafe1(IpNumber1.Text) & " +net_port " & BatchSafe1(PortNumber1.Text) & " +net_socksport " & BatchSafe1(QueryNumber1.Text) & " +exec DedServer1s.cfg")
         End If
         ' Piping "echo." into time supplies an empty answer, so time prints the current time
         ' without waiting for input. find keeps only the line containing "current", and >> appends

@@ -6,7 +6,7 @@ Partial Public Class CDSP
     ''' redirect output, expand variables or break quoting in the launch line. For example,
     ''' "28960&amp;x" becomes "28960x". A null value gives an empty string.
     ''' </summary>
-    Private Shared Function BatchSafe(ByVal value As String) As String
+    Private Shared Function BatchSafe2(ByVal value As String) As String
         If value Is Nothing Then Return ""
         Dim result As String = value
         For Each bad As Char In "&|<>^%""()"
@@ -68,9 +68,9 @@ Partial Public Class CDSP
         If Internet2.Checked = True Then
             ' Only IP, port and query port are cleaned, because only they go into the batch file;
             ' the two launch lines differ only in the +dedicated number, so keep them in step.
-            sw1.WriteLine("CoD2MP_s.exe +dedicated 2 +net_ip " & BatchSafe(IpNumber2.Text) & " +net_port " & BatchSafe(PortNumber2.Text) & " +net_socksport " & BatchSafe(QueryNumber2.Text) & " +exec DedServer2s.cfg")
+            sw1.WriteLine("CoD2MP_s.exe +dedicated 2 +net_ip " & BatchSafe2(IpNumber2.Text) & " +net_port " & BatchSafe2(PortNumber2.Text) & " +net_socksport " & BatchSafe2(QueryNumber2.Text) & " +exec DedServer2s.cfg")
         Else
-            sw1.WriteLine("CoD2MP_s.exe +dedicated 1 +net_ip " & BatchSafe(IpNumber2.Text) & " +net_port " & BatchSafe(PortNumber2.Text) & " +net_socksport " & BatchSafe(QueryNumber2.Text) & " +exec DedServer2s.cfg")
+            sw1.WriteLine("CoD2MP_s.exe +dedicated 1 +net_ip " & BatchSafe2(IpNumber2.Text) & " +net_port " & BatchSafe2(PortNumber2.Text) & " +net_socksport " & BatchSafe2(QueryNumber2.Text) & " +exec DedServer2s.cfg")
         End If
         ' Piping a blank line into time stops it from waiting for a new time, and find keeps only
         ' the line with the current time, which is appended to the log.

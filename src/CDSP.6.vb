@@ -1,7 +1,7 @@
 Partial Public Class CDSP
     Inherits System.Windows.Forms.Form
 
-    Private Function BatchSafe(ByVal value As String) As String
+    Private Function BatchSafe3(ByVal value As String) As String
         If value Is Nothing Then Return value
         For Each c As Char In "&|<>^%""" & vbCr & vbLf
             value = value.Replace(c, "")
@@ -57,9 +57,9 @@ Partial Public Class CDSP
         If Internet3.Checked = True Then
             ' Only these three fields pass through BatchSafe, because they are the only ones
             ' placed in the batch line.
-            batf.WriteLine("CoD2MP_s.exe +dedicated 2 +net_ip " + BatchSafe(IpNumber3.Text) + " +net_port " + BatchSafe(PortNumber3.Text) + " +net_socksport " + BatchSafe(QueryNumber3.Text) + " +exec DedServer3s.cfg")
+            batf.WriteLine("CoD2MP_s.exe +dedicated 2 +net_ip " + BatchSafe3(IpNumber3.Text) + " +net_port " + BatchSafe3(PortNumber3.Text) + " +net_socksport " + BatchSafe3(QueryNumber3.Text) + " +exec DedServer3s.cfg")
         Else
-            batf.WriteLine("CoD2MP_s.exe +dedicated 1 +net_ip " + BatchSafe(IpNumber3.Text) + " +net_port " + BatchSafe(PortNumber3.Text) + " +net_socksport " + BatchSafe(QueryNumber3.Text) + " +exec DedServer3s.cfg")
+            batf.WriteLine("CoD2MP_s.exe +dedicated 1 +net_ip " + BatchSafe3(IpNumber3.Text) + " +net_port " + BatchSafe3(PortNumber3.Text) + " +net_socksport " + BatchSafe3(QueryNumber3.Text) + " +exec DedServer3s.cfg")
         End If
         ' Pipes an empty line into "time" so it prints the current time without waiting for input.
         ' The "current" line is appended to dedserver3.log.

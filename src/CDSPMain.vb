@@ -53,10 +53,10 @@ Partial Public Class CDSP
         'If the server is to show up in the Internet
         If Internet5.Checked = True Then
             'Write the server to be connected to internet with required options
-            w.WriteLine("CoD2MP_s.exe +dedicated 2 +net_ip " & BatchSafe(IpNumber5.Text) & " +net_port " & BatchSafe(PortNumber5.Text) & " +net_socksport " & BatchSafe(QueryNumber5.Text) & " +exec " & "DedServer5s.cfg")
+            w.WriteLine("CoD2MP_s.exe +dedicated 2 +net_ip " & BatchSafe5(IpNumber5.Text) & " +net_port " & BatchSafe5(PortNumber5.Text) & " +net_socksport " & BatchSafe5(QueryNumber5.Text) & " +exec " & "DedServer5s.cfg")
         Else
             'Write the server to be LAN with required options
-            w.WriteLine("CoD2MP_s.exe +dedicated 1 +net_ip " & BatchSafe(IpNumber5.Text) & " +net_port " & BatchSafe(PortNumber5.Text) & " +net_socksport " & BatchSafe(QueryNumber5.Text) & " +exec " & "DedServer5s.cfg")
+            w.WriteLine("CoD2MP_s.exe +dedicated 1 +net_ip " & BatchSafe5(IpNumber5.Text) & " +net_port " & BatchSafe5(PortNumber5.Text) & " +net_socksport " & BatchSafe5(QueryNumber5.Text) & " +exec " & "DedServer5s.cfg")
         End If
         ' Piping an empty echo into time answers its prompt so the script does not stop for input.
         ' The find filter keeps only the line holding the time. This appends one timestamp to
@@ -253,7 +253,7 @@ Partial Public Class CDSP
     End Sub
 
     'Keeps only characters that are safe on a batch command line
-    Private Function BatchSafe(ByVal value As String) As String
+    Private Function BatchSafe5(ByVal value As String) As String
         ' A missing value becomes an empty argument instead of failing.
         If value Is Nothing Then Return ""
         Dim result As New System.Text.StringBuilder()
