@@ -8,7 +8,7 @@ Partial Public Class CDSP
     Private Function BatchSafe4(ByVal value As String) As String
         Dim result As String = ""
         For Each ch As Char In value
-            If "&|<>^%""()" & vbCr & vbLf.IndexOf(ch) < 0 Then
+            If ("&|<>^%""()" & vbCr & vbLf).IndexOf(ch) < 0 Then
                 result &= ch
             End If
         Next
