@@ -12,11 +12,13 @@ Imports Xunit
 ''' </summary>
 Friend Module Installed
 
-    ''' <summary>Copies the build's output folder, links included, into a new folder and makes it current.</summary>
+    ''' <summary>Copies CDSP.exe and its installed files, links included, into a new folder and makes it current.</summary>
     Function FreshFolder() As String
         Dim folder As String = Path.Combine(Path.GetTempPath(), "cdsp-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
-        Using copy As Process = Process.Start(New ProcessStartInfo("cp", "-a """ & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, ".") & """ """ & folder & """") With {.UseShellExecute = False})
+        Dim copyInstall As New ProcessStartInfo("sh", "-c ""cp -a CDSP.exe DedServer*.bat main* '" & folder & "'""") With {
+            .WorkingDirectory = AppDomain.CurrentDomain.BaseDirectory, .UseShellExecute = False}
+        Using copy As Process = Process.Start(copyInstall)
             copy.WaitForExit()
             Assert.Equal(0, copy.ExitCode)
         End Using
