@@ -148,9 +148,9 @@ Partial Public Class CDSP
             cfgWriter.WriteLine("sv_disableClientConsole 0")
         End If
         If ForceYes1.Checked = True Then
-            cfgWriter.WriteLine("scr_forceespawn 1")
+            cfgWriter.WriteLine("scr_forcerespawn 1")
         Else
-            cfgWriter.WriteLine("scr_forceespawn 0")
+            cfgWriter.WriteLine("scr_forcerespawn 0")
         End If
         If BloodYes1.Checked = True Then
             cfgWriter.WriteLine("cg_blood 1")
@@ -180,9 +180,9 @@ Partial Public Class CDSP
         Dim strLine As String
         Dim i As Integer
         Dim sMapRotation As String
-        sMapRotation = "sv_maproatation"
+        sMapRotation = "sv_maprotation"
         ' All maps go on one line in list order. For example, items "A" and "B" give
-        ' "sv_maproatation map A map B", and duplicates appear as separate steps.
+        ' "sv_maprotation map A map B", and duplicates appear as separate steps.
         For Each strLine In MapList1.Items
             sMapRotation = sMapRotation & " " & "map" & " " & strLine
         Next

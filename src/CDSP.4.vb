@@ -122,9 +122,9 @@ Partial Public Class CDSP
             sw3.WriteLine("sv_disableClientConsole 0")
         End If
         If ForceYes2.Checked = True Then
-            sw3.WriteLine("scr_forceespawn 1")
+            sw3.WriteLine("scr_forcerespawn 1")
         Else
-            sw3.WriteLine("scr_forceespawn 0")
+            sw3.WriteLine("scr_forcerespawn 0")
         End If
         If BloodYes2.Checked = True Then
             sw3.WriteLine("cg_blood 1")
@@ -151,7 +151,7 @@ Partial Public Class CDSP
         sw3.WriteLine("rcon_password " & Chr(34) & Rcon2.Text & Chr(34))
         sw3.WriteLine("sv_hostname " & Chr(34) & ServerName2.Text & Chr(34))
         sw3.WriteLine("g_gametype " & Chr(34) & MapType2.Text & Chr(34))
-        Dim maps2 As String = "sv_maproatation"
+        Dim maps2 As String = "sv_maprotation"
         Dim mapsr2 As String
         ' Items are read as strings, which is what AddMap2 adds. Two entries A and B give the line
         ' "... map A map B".

@@ -106,9 +106,9 @@ Partial Public Class CDSP
             cfgf.WriteLine("sv_disableClientConsole 0")
         End If
         If ForceYes3.Checked = True Then
-            cfgf.WriteLine("scr_forceespawn 1")
+            cfgf.WriteLine("scr_forcerespawn 1")
         Else
-            cfgf.WriteLine("scr_forceespawn 0")
+            cfgf.WriteLine("scr_forcerespawn 0")
         End If
         If BloodYes3.Checked = True Then
             cfgf.WriteLine("cg_blood 1")
@@ -134,14 +134,14 @@ Partial Public Class CDSP
         cfgf.WriteLine("rcon_password " + Chr(34) + Rcon3.Text + Chr(34))
         cfgf.WriteLine("sv_hostname " + Chr(34) + ServerName3.Text + Chr(34))
         cfgf.WriteLine("g_gametype " + Chr(34) + MapType3.Text + Chr(34))
-        Dim last As String = "sv_maproatation"
+        Dim last As String = "sv_maprotation"
         ' Every item is treated as a String. AddMap3 only adds ChooseMap3.Text, so that holds.
         For Each map3 As String In MapList3.Items
             last = last + " map " + map3
         Next
         cfgf.WriteLine(last)
         ' The Count check at the top guarantees at least one map, so this index is never -1. For
-        ' maps a and b, the lines are "sv_maproatation map a map b" and then "Map b", so the last
+        ' maps a and b, the lines are "sv_maprotation map a map b" and then "Map b", so the last
         ' listed map loads first.
         cfgf.WriteLine("Map " & MapList3.Items(MapList3.Items.Count - 1))
         cfgf.Flush()

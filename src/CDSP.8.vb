@@ -119,9 +119,9 @@ Partial Public Class CDSP
                 sw2.WriteLine("sv_disableClientConsole 0")
             End If
             If ForceYes4.Checked Then
-                sw2.WriteLine("scr_forceespawn 1")
+                sw2.WriteLine("scr_forcerespawn 1")
             Else
-                sw2.WriteLine("scr_forceespawn 0")
+                sw2.WriteLine("scr_forcerespawn 0")
             End If
             If BloodYes4.Checked Then
                 sw2.WriteLine("cg_blood 1")
@@ -149,8 +149,8 @@ Partial Public Class CDSP
             sw2.WriteLine("g_gametype " & Chr(34) & MapType4.Text & Chr(34))
             Dim DisplayText As String
             ' Each map becomes a "map <name>" pair in list order. For example, mp_toujane and
-            ' mp_carentan give "sv_maproatation map mp_toujane map mp_carentan".
-            DisplayText = "sv_maproatation"
+            ' mp_carentan give "sv_maprotation map mp_toujane map mp_carentan".
+            DisplayText = "sv_maprotation"
             For Each item As String In MapList4.Items
                 DisplayText &= " map " & item
             Next

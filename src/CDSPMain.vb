@@ -107,9 +107,9 @@ Partial Public Class CDSP
             wcfg.WriteLine("sv_disableClientConsole 0")
         End If
         If ForceYes5.Checked = True Then
-            wcfg.WriteLine("scr_forceespawn 1")
+            wcfg.WriteLine("scr_forcerespawn 1")
         Else
-            wcfg.WriteLine("scr_forceespawn 0")
+            wcfg.WriteLine("scr_forcerespawn 0")
         End If
         If BloodYes5.Checked = True Then
             wcfg.WriteLine("cg_blood 1")
@@ -138,10 +138,10 @@ Partial Public Class CDSP
         wcfg.WriteLine("g_gametype " & Chr(34) & MapType5.Text & Chr(34))
 
         Dim maplist As String
-        maplist = "sv_maproatation"
+        maplist = "sv_maprotation"
 
         ' The rotation is one line in list order. For example, items mp_a and mp_b give
-        ' "sv_maproatation map mp_a map mp_b".
+        ' "sv_maprotation map mp_a map mp_b".
         For Each item As String In MapList5.Items
             maplist = maplist & " map " & item
         Next

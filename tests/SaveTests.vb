@@ -21,9 +21,9 @@ Public Class SaveTests
                 "echo.", "GOTO LOOP"}, File.ReadAllLines("DedServer" & tab & ".bat"))
             Assert.Equal({"sv_maxclients ""16""", "scr_dm_scorelimit ""50""", "scr_tdm_scorelimit ""100""", "scr_ctf_scorelimit ""5""",
                 "scr_hq_scorelimit ""300""", "scr_sd_scorelimit ""10""", "sv_allowdownload 1", "scr_teambalance 0", "sv_cheats 1",
-                "scr_friendlyfire 0", "sv_disableClientConsole 1", "scr_forceespawn 0", "cg_blood 1", "g_deadChat 0", "scr_killcam 1",
+                "scr_friendlyfire 0", "sv_disableClientConsole 1", "scr_forcerespawn 0", "cg_blood 1", "g_deadChat 0", "scr_killcam 1",
                 "sv_running 0", "password ""secret""", "rcon_password ""admin pass""", "sv_hostname ""My Server""", "g_gametype ""tdm""",
-                "sv_maproatation map mp_toujane map mp_carentan", "Map mp_carentan"}, File.ReadAllLines("main/DedServer" & tab & "s.cfg"))
+                "sv_maprotation map mp_toujane map mp_carentan", "Map mp_carentan"}, File.ReadAllLines("main/DedServer" & tab & "s.cfg"))
             Assert.Equal({"Internet: On", "127.0.0.1&x", "28960", "20710", "16", "50", "100", "5", "300", "10",
                 "Allow Download: 1", "Team Balance: 0", "Cheats: 1", "Friendly Fire: 0", "Disable Client Consoles: 1",
                 "Force Respawn: 0", "Blood: 1", "Dead Chat: 0", "Kill Cam: 1", "Running: 0", "tdm", "secret", "admin pass", "My Server"},
