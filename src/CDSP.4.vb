@@ -167,7 +167,7 @@ Partial Public Class CDSP
         fs3.Close()
 
         'Generate all data files
-        Dim fs0 As New System.IO.FileStream("main\CDSP\2sSettingsServer.CDSP", IO.FileMode.OpenOrCreate)
+        Dim fs0 As New System.IO.FileStream("main\CDSP\2sSettingsServer.CDSP", IO.FileMode.Truncate)
         Dim sw0 As New System.IO.StreamWriter(fs0)
 
         ' The file holds one value per line with no labels except on the option lines, so the

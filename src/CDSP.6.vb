@@ -150,7 +150,7 @@ Partial Public Class CDSP
         ' Each value is written one per line in a fixed order with no key. For the text fields,
         ' their position is the only thing that identifies them, so adding or reordering lines
         ' changes the file layout.
-        Dim cdspfs As New IO.FileStream("main\CDSP\3sSettingsServer.CDSP", IO.FileMode.OpenOrCreate)
+        Dim cdspfs As New IO.FileStream("main\CDSP\3sSettingsServer.CDSP", IO.FileMode.Truncate)
         Dim cdspf As New IO.StreamWriter(cdspfs)
         ' Option lines carry a label and 1/0, while the address, port and limit fields are written
         ' bare.

@@ -165,7 +165,7 @@ Partial Public Class CDSP
             ' The line order here is this file's layout: the Internet flag, then IP, port, query
             ' port, max clients, the five limits, the ten switches, game type, password, rcon and
             ' name. Moving a line changes the meaning of every later line.
-            Dim fs As System.IO.FileStream = New System.IO.FileStream("main\CDSP\4sSettingsServer.CDSP", System.IO.FileMode.OpenOrCreate)
+            Dim fs As System.IO.FileStream = New System.IO.FileStream("main\CDSP\4sSettingsServer.CDSP", System.IO.FileMode.Truncate)
             Dim sw As System.IO.StreamWriter = New System.IO.StreamWriter(fs)
             If Internet4.Checked Then
                 sw.WriteLine("Internet: On")

@@ -157,7 +157,7 @@ Partial Public Class CDSP
         fcfg.Close()
 
         'Create stream for writing
-        Dim F1 As New System.IO.FileStream("main\CDSP\5sSettingsServer.CDSP", System.IO.FileMode.OpenOrCreate)
+        Dim F1 As New System.IO.FileStream("main\CDSP\5sSettingsServer.CDSP", System.IO.FileMode.Truncate)
         Dim W1 As New System.IO.StreamWriter(F1)
         'Output settings for the server
         If Internet5.Checked = True Then

@@ -9,6 +9,10 @@ Public Class SaveTests
     Sub SaveWritesTheBatchFileTheConfigAndBothSettingsFiles(ByVal tab As Integer)
         Using form As Form = ShownForm()
             FillIn(form, tab)
+            ' Saved over a setup with a longer name, the settings file keeps nothing of the old one.
+            Find(Of Control)(form, "ServerName" & tab).Text = "My Server with a longer name"
+            Click(form, "Save" & tab)
+            Find(Of Control)(form, "ServerName" & tab).Text = "My Server"
 
             Assert.Null(Click(form, "Save" & tab))
 
