@@ -35,7 +35,7 @@ Partial Public Class CDSP
                 MsgBox("Error. Cannot proceed, unable to find file '1sSettingsServer.CDSP' in folder 'main\CDSP'. Please reinstall the program and try again.", MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, "Custom Dedicated Server Planner")
                 Exit Sub
             End If
-            Dim Stream1 As FileStream = New FileStream("main\CDSP\1sSettingsServer.CDSP", FileMode.Open)
+            Dim Stream1 As FileStream = New FileStream("main\CDSP\1sSettingsServer.CDSP", FileMode.Open, FileAccess.Read)
             Dim Reading1 As StreamReader = New StreamReader(Stream1)
             With Reading1
                 ' Anything other than exactly "Internet: On", including a missing line, selects
@@ -128,7 +128,7 @@ Partial Public Class CDSP
                 MsgBox("Error. Cannot proceed, unable to find file '1sSettingsMaps.CDSP' in folder 'main\CDSP'. Please reinstall the program and try again.", MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, "Custom Dedicated Server Planner")
                 Exit Sub
             End If
-            Dim Stream2 As FileStream = New FileStream("main\CDSP\1sSettingsMaps.CDSP", FileMode.Open)
+            Dim Stream2 As FileStream = New FileStream("main\CDSP\1sSettingsMaps.CDSP", FileMode.Open, FileAccess.Read)
             Dim Reading2 As StreamReader = New StreamReader(Stream2)
             ' Checked means append, so entries go after what is already in MapList5 and duplicates
             ' are not filtered. Unchecked replaces the list.
@@ -157,7 +157,7 @@ Partial Public Class CDSP
                 MsgBox("Error. Cannot proceed, unable to find file '2sSettingsServer.CDSP' in folder 'main'. Please reinstall the program and try again.", MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, "Custom Dedicated Server Planner")
                 Exit Sub
             End If
-            Dim Stream3 As FileStream = New FileStream("main\CDSP\2sSettingsServer.CDSP", FileMode.Open)
+            Dim Stream3 As FileStream = New FileStream("main\CDSP\2sSettingsServer.CDSP", FileMode.Open, FileAccess.Read)
             Dim Reading3 As StreamReader = New StreamReader(Stream3)
             With Reading3
                 If Reading3.ReadLine = "Internet: On" Then
@@ -237,7 +237,7 @@ Partial Public Class CDSP
                 MsgBox("Error. Cannot proceed, unable to find file '2sSettingsMaps.CDSP' in folder 'main\CDSP'. Please reinstall the program and try again.", MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, "Custom Dedicated Server Planner")
                 Exit Sub
             End If
-            Dim Stream4 As FileStream = New FileStream("main\CDSP\2sSettingsMaps.CDSP", FileMode.Open)
+            Dim Stream4 As FileStream = New FileStream("main\CDSP\2sSettingsMaps.CDSP", FileMode.Open, FileAccess.Read)
             Dim Reading4 As StreamReader = New StreamReader(Stream4)
             If AddOrLoad5.Checked = True Then
                 Do While Reading4.Peek <> -1
@@ -260,7 +260,7 @@ Partial Public Class CDSP
                 MsgBox("Error. Cannot proceed, unable to find file '3sSettingsServer.CDSP' in folder 'main'. Please reinstall the program and try again.", MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, "Custom Dedicated Server Planner")
                 Exit Sub
             End If
-            Dim Stream5 As FileStream = New FileStream("main\CDSP\3sSettingsServer.CDSP", FileMode.Open)
+            Dim Stream5 As FileStream = New FileStream("main\CDSP\3sSettingsServer.CDSP", FileMode.Open, FileAccess.Read)
             Dim Reading5 As StreamReader = New StreamReader(Stream5)
             With Reading5
                 If Reading5.ReadLine = "Internet: On" Then
@@ -340,7 +340,7 @@ Partial Public Class CDSP
                 MsgBox("Error. Cannot proceed, unable to find file '3sSettingsMaps.CDSP' in folder 'main\CDSP'. Please reinstall the program and try again.", MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, "Custom Dedicated Server Planner")
                 Exit Sub
             End If
-            Dim Stream6 As FileStream = New FileStream("main\CDSP\3sSettingsMaps.CDSP", FileMode.Open)
+            Dim Stream6 As FileStream = New FileStream("main\CDSP\3sSettingsMaps.CDSP", FileMode.Open, FileAccess.Read)
             Dim Reading6 As StreamReader = New StreamReader(Stream6)
             If AddOrLoad5.Checked = True Then
                 Do While Reading6.Peek <> -1
@@ -363,7 +363,7 @@ Partial Public Class CDSP
                 MsgBox("Error. Cannot proceed, unable to find file '4sSettingsServer.CDSP' in folder 'main'. Please reinstall the program and try again.", MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, "Custom Dedicated Server Planner")
                 Exit Sub
             End If
-            Dim Stream7 As FileStream = New FileStream("main\CDSP\4sSettingsServer.CDSP", FileMode.Open)
+            Dim Stream7 As FileStream = New FileStream("main\CDSP\4sSettingsServer.CDSP", FileMode.Open, FileAccess.Read)
             Dim Reading7 As StreamReader = New StreamReader(Stream7)
             With Reading7
                 If Reading7.ReadLine = "Internet: On" Then
@@ -443,7 +443,7 @@ Partial Public Class CDSP
                 MsgBox("Error. Cannot proceed, unable to find file '4sSettingsMaps.CDSP' in folder 'main\CDSP'. Please reinstall the program and try again.", MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, "Custom Dedicated Server Planner")
                 Exit Sub
             End If
-            Dim Stream8 As FileStream = New FileStream("main\CDSP\4sSettingsMaps.CDSP", FileMode.Open)
+            Dim Stream8 As FileStream = New FileStream("main\CDSP\4sSettingsMaps.CDSP", FileMode.Open, FileAccess.Read)
             Dim Reading8 As StreamReader = New StreamReader(Stream8)
             If AddOrLoad5.Checked = True Then
                 Do While Reading8.Peek <> -1
@@ -466,7 +466,7 @@ Partial Public Class CDSP
                 MsgBox("Error. Cannot proceed, unable to find file '5sSettingsServer.CDSP' in folder 'main'. Please reinstall the program and try again.", MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, "Custom Dedicated Server Planner")
                 Exit Sub
             End If
-            Dim Stream9 As FileStream = New FileStream("main\CDSP\5sSettingsServer.CDSP", FileMode.Open)
+            Dim Stream9 As FileStream = New FileStream("main\CDSP\5sSettingsServer.CDSP", FileMode.Open, FileAccess.Read)
             Dim Reading9 As StreamReader = New StreamReader(Stream9)
             With Reading9
                 If Reading9.ReadLine = "Internet: On" Then
@@ -546,7 +546,7 @@ Partial Public Class CDSP
                 MsgBox("Error. Cannot proceed, unable to find file '5sSettingsMaps.CDSP' in folder 'main\CDSP'. Please reinstall the program and try again.", MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, "Custom Dedicated Server Planner")
                 Exit Sub
             End If
-            Dim Stream10 As FileStream = New FileStream("main\CDSP\5sSettingsMaps.CDSP", FileMode.Open)
+            Dim Stream10 As FileStream = New FileStream("main\CDSP\5sSettingsMaps.CDSP", FileMode.Open, FileAccess.Read)
             Dim Reading10 As StreamReader = New StreamReader(Stream10)
             If AddOrLoad5.Checked = True Then
                 Do While Reading10.Peek <> -1

@@ -31,7 +31,7 @@ Partial Public Class CDSP
 
             ' The path is relative, so it resolves against the process's current working
             ' directory, not the folder of the executable.
-            Dim File As New System.IO.FileStream("main\CDSP\1sSettingsServer.CDSP", System.IO.FileMode.Open)
+            Dim File As New System.IO.FileStream("main\CDSP\1sSettingsServer.CDSP", System.IO.FileMode.Open, System.IO.FileAccess.Read)
             ' The reader decodes as UTF-8 unless the file starts with a byte order mark for
             ' another Unicode encoding.
             Dim SR As New System.IO.StreamReader(File)
@@ -125,7 +125,7 @@ Partial Public Class CDSP
                 Exit Sub
             End If
 
-            Dim File2 As New System.IO.FileStream("main\CDSP\1sSettingsMaps.CDSP", System.IO.FileMode.Open)
+            Dim File2 As New System.IO.FileStream("main\CDSP\1sSettingsMaps.CDSP", System.IO.FileMode.Open, System.IO.FileAccess.Read)
             Dim SR2 As New System.IO.StreamReader(File2)
             ' When AddOrLoad1 is checked, the file's maps are appended after the existing entries
             ' with no check for duplicates. When it is unchecked, the list is replaced.
@@ -152,7 +152,7 @@ Partial Public Class CDSP
                 Exit Sub
             End If
 
-            Dim File As New System.IO.FileStream("main\CDSP\2sSettingsServer.CDSP", System.IO.FileMode.Open)
+            Dim File As New System.IO.FileStream("main\CDSP\2sSettingsServer.CDSP", System.IO.FileMode.Open, System.IO.FileAccess.Read)
             Dim SR As New System.IO.StreamReader(File)
             With SR
                 If SR.ReadLine = "Internet: On" Then
@@ -235,7 +235,7 @@ Partial Public Class CDSP
                 Exit Sub
             End If
 
-            Dim File2 As New System.IO.FileStream("main\CDSP\2sSettingsMaps.CDSP", System.IO.FileMode.Open)
+            Dim File2 As New System.IO.FileStream("main\CDSP\2sSettingsMaps.CDSP", System.IO.FileMode.Open, System.IO.FileAccess.Read)
             Dim SR2 As New System.IO.StreamReader(File2)
             If AddOrLoad1.Checked = False Then
                 MapList1.Items.Clear()
@@ -256,7 +256,7 @@ Partial Public Class CDSP
                 Exit Sub
             End If
 
-            Dim File As New System.IO.FileStream("main\CDSP\3sSettingsServer.CDSP", System.IO.FileMode.Open)
+            Dim File As New System.IO.FileStream("main\CDSP\3sSettingsServer.CDSP", System.IO.FileMode.Open, System.IO.FileAccess.Read)
             Dim SR As New System.IO.StreamReader(File)
             With SR
                 If SR.ReadLine = "Internet: On" Then
@@ -339,7 +339,7 @@ Partial Public Class CDSP
                 Exit Sub
             End If
 
-            Dim File2 As New System.IO.FileStream("main\CDSP\3sSettingsMaps.CDSP", System.IO.FileMode.Open)
+            Dim File2 As New System.IO.FileStream("main\CDSP\3sSettingsMaps.CDSP", System.IO.FileMode.Open, System.IO.FileAccess.Read)
             Dim SR2 As New System.IO.StreamReader(File2)
             If AddOrLoad1.Checked = False Then
                 MapList1.Items.Clear()
@@ -360,7 +360,7 @@ Partial Public Class CDSP
                 Exit Sub
             End If
 
-            Dim File As New System.IO.FileStream("main\CDSP\4sSettingsServer.CDSP", System.IO.FileMode.Open)
+            Dim File As New System.IO.FileStream("main\CDSP\4sSettingsServer.CDSP", System.IO.FileMode.Open, System.IO.FileAccess.Read)
             Dim SR As New System.IO.StreamReader(File)
             With SR
                 If SR.ReadLine = "Internet: On" Then
@@ -443,7 +443,7 @@ Partial Public Class CDSP
                 Exit Sub
             End If
 
-            Dim File2 As New System.IO.FileStream("main\CDSP\4sSettingsMaps.CDSP", System.IO.FileMode.Open)
+            Dim File2 As New System.IO.FileStream("main\CDSP\4sSettingsMaps.CDSP", System.IO.FileMode.Open, System.IO.FileAccess.Read)
             Dim SR2 As New System.IO.StreamReader(File2)
             If AddOrLoad1.Checked = False Then
                 MapList1.Items.Clear()
@@ -464,7 +464,7 @@ Partial Public Class CDSP
                 Exit Sub
             End If
 
-            Dim File As New System.IO.FileStream("main\CDSP\5sSettingsServer.CDSP", System.IO.FileMode.Open)
+            Dim File As New System.IO.FileStream("main\CDSP\5sSettingsServer.CDSP", System.IO.FileMode.Open, System.IO.FileAccess.Read)
             Dim SR As New System.IO.StreamReader(File)
             With SR
                 If SR.ReadLine = "Internet: On" Then
@@ -547,7 +547,7 @@ Partial Public Class CDSP
                 Exit Sub
             End If
 
-            Dim File2 As New System.IO.FileStream("main\CDSP\5sSettingsMaps.CDSP", System.IO.FileMode.Open)
+            Dim File2 As New System.IO.FileStream("main\CDSP\5sSettingsMaps.CDSP", System.IO.FileMode.Open, System.IO.FileAccess.Read)
             Dim SR2 As New System.IO.StreamReader(File2)
             If AddOrLoad1.Checked = False Then
                 MapList1.Items.Clear()

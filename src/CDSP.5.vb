@@ -44,7 +44,7 @@ Partial Public Class CDSP
             End If
 
             'Variables
-            Dim MyDirectoryInfo2 As FileStream = New FileStream("main\CDSP\1sSettingsServer.CDSP", FileMode.Open)
+            Dim MyDirectoryInfo2 As FileStream = New FileStream("main\CDSP\1sSettingsServer.CDSP", FileMode.Open, FileAccess.Read)
             ' The reader detects a byte order mark and otherwise decodes as UTF-8. Closing it also
             ' closes the FileStream beneath it, so the FileStream.Close that follows has no
             ' further effect.
@@ -143,7 +143,7 @@ Partial Public Class CDSP
             End If
 
             'Variables
-            Dim MyDirectoryInfo3 As FileStream = New FileStream("main\CDSP\1sSettingsMaps.CDSP", FileMode.Open)
+            Dim MyDirectoryInfo3 As FileStream = New FileStream("main\CDSP\1sSettingsMaps.CDSP", FileMode.Open, FileAccess.Read)
             ' The maps file has no header and no fixed length; every line is taken as one map
             ' name.
             Dim MyStreamReader3 As StreamReader = New StreamReader(MyDirectoryInfo3)
@@ -185,7 +185,7 @@ Partial Public Class CDSP
             End If
 
             'Variables
-            Dim MyDirectoryInfo4 As FileStream = New FileStream("main\CDSP\2sSettingsServer.CDSP", FileMode.Open)
+            Dim MyDirectoryInfo4 As FileStream = New FileStream("main\CDSP\2sSettingsServer.CDSP", FileMode.Open, FileAccess.Read)
             Dim MyStreamReader4 As StreamReader = New StreamReader(MyDirectoryInfo4)
 
             With MyStreamReader4
@@ -276,7 +276,7 @@ Partial Public Class CDSP
             End If
 
             'Variables
-            Dim MyDirectoryInfo5 As FileStream = New FileStream("main\CDSP\2sSettingsMaps.CDSP", FileMode.Open)
+            Dim MyDirectoryInfo5 As FileStream = New FileStream("main\CDSP\2sSettingsMaps.CDSP", FileMode.Open, FileAccess.Read)
             Dim MyStreamReader5 As StreamReader = New StreamReader(MyDirectoryInfo5)
 
             With MyStreamReader5
@@ -308,7 +308,7 @@ Partial Public Class CDSP
             End If
 
             'Variables
-            Dim MyDirectoryInfo6 As FileStream = New FileStream("main\CDSP\3sSettingsServer.CDSP", FileMode.Open)
+            Dim MyDirectoryInfo6 As FileStream = New FileStream("main\CDSP\3sSettingsServer.CDSP", FileMode.Open, FileAccess.Read)
             Dim MyStreamReader6 As StreamReader = New StreamReader(MyDirectoryInfo6)
 
             With MyStreamReader6
@@ -399,7 +399,7 @@ Partial Public Class CDSP
             End If
 
             'Variables
-            Dim MyDirectoryInfo7 As FileStream = New FileStream("main\CDSP\3sSettingsMaps.CDSP", FileMode.Open)
+            Dim MyDirectoryInfo7 As FileStream = New FileStream("main\CDSP\3sSettingsMaps.CDSP", FileMode.Open, FileAccess.Read)
             Dim MyStreamReader7 As StreamReader = New StreamReader(MyDirectoryInfo7)
 
             With MyStreamReader7
@@ -431,7 +431,7 @@ Partial Public Class CDSP
             End If
 
             'Variables
-            Dim MyDirectoryInfo8 As FileStream = New FileStream("main\CDSP\4sSettingsServer.CDSP", FileMode.Open)
+            Dim MyDirectoryInfo8 As FileStream = New FileStream("main\CDSP\4sSettingsServer.CDSP", FileMode.Open, FileAccess.Read)
             Dim MyStreamReader8 As StreamReader = New StreamReader(MyDirectoryInfo8)
 
             With MyStreamReader8
@@ -522,7 +522,7 @@ Partial Public Class CDSP
             End If
 
             'Variables
-            Dim MyDirectoryInfo9 As FileStream = New FileStream("main\CDSP\4sSettingsMaps.CDSP", FileMode.Open)
+            Dim MyDirectoryInfo9 As FileStream = New FileStream("main\CDSP\4sSettingsMaps.CDSP", FileMode.Open, FileAccess.Read)
             Dim MyStreamReader9 As StreamReader = New StreamReader(MyDirectoryInfo9)
 
             With MyStreamReader9
@@ -554,7 +554,7 @@ Partial Public Class CDSP
             End If
 
             'Variables
-            Dim MyDirectoryInfo10 As FileStream = New FileStream("main\CDSP\5sSettingsServer.CDSP", FileMode.Open)
+            Dim MyDirectoryInfo10 As FileStream = New FileStream("main\CDSP\5sSettingsServer.CDSP", FileMode.Open, FileAccess.Read)
             Dim MyStreamReader10 As StreamReader = New StreamReader(MyDirectoryInfo10)
 
             With MyStreamReader10
@@ -645,7 +645,7 @@ Partial Public Class CDSP
             End If
 
             'Variables
-            Dim MyDirectoryInfo11 As FileStream = New FileStream("main\CDSP\5sSettingsMaps.CDSP", FileMode.Open)
+            Dim MyDirectoryInfo11 As FileStream = New FileStream("main\CDSP\5sSettingsMaps.CDSP", FileMode.Open, FileAccess.Read)
             Dim MyStreamReader11 As StreamReader = New StreamReader(MyDirectoryInfo11)
 
             With MyStreamReader11

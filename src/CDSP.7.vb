@@ -25,7 +25,7 @@ Partial Public Class CDSP
 
             ' The path is relative, so it is resolved against the process's current directory, not
             ' the folder the program runs from.
-            Dim Filename1 As New System.IO.FileStream("main\CDSP\1sSettingsServer.CDSP", IO.FileMode.Open)
+            Dim Filename1 As New System.IO.FileStream("main\CDSP\1sSettingsServer.CDSP", IO.FileMode.Open, IO.FileAccess.Read)
             Dim reader1 As New System.IO.StreamReader(Filename1)
 
             ' The network mode is the first line of the file and must read exactly "Internet: On".
@@ -140,7 +140,7 @@ Partial Public Class CDSP
 
             ' The map file is opened only after the server file is closed, so only one preset file
             ' is open at a time.
-            Dim Filename2 As New System.IO.FileStream("main\CDSP\1sSettingsMaps.CDSP", IO.FileMode.Open)
+            Dim Filename2 As New System.IO.FileStream("main\CDSP\1sSettingsMaps.CDSP", IO.FileMode.Open, IO.FileAccess.Read)
             Dim reader2 As New System.IO.StreamReader(Filename2)
 
             ' When AddOrLoad3 is ticked, the preset's maps are appended to the current list.
@@ -174,7 +174,7 @@ Partial Public Class CDSP
 
             ' This branch reads the same 24-line layout as the first branch and differs only in
             ' the "2" in the file names.
-            Dim Filename1A As New System.IO.FileStream("main\CDSP\2sSettingsServer.CDSP", IO.FileMode.Open)
+            Dim Filename1A As New System.IO.FileStream("main\CDSP\2sSettingsServer.CDSP", IO.FileMode.Open, IO.FileAccess.Read)
             Dim reader1A As New System.IO.StreamReader(Filename1A)
 
             If reader1A.ReadLine() = "Internet: On" Then
@@ -270,7 +270,7 @@ Partial Public Class CDSP
                 Exit Sub
             End If
 
-            Dim Filename2A As New System.IO.FileStream("main\CDSP\2sSettingsMaps.CDSP", IO.FileMode.Open)
+            Dim Filename2A As New System.IO.FileStream("main\CDSP\2sSettingsMaps.CDSP", IO.FileMode.Open, IO.FileAccess.Read)
             Dim reader2A As New System.IO.StreamReader(Filename2A)
 
             ' This follows the same add-or-replace rule as the first preset, and the check runs
@@ -297,7 +297,7 @@ Partial Public Class CDSP
                 Exit Sub
             End If
 
-            Dim Filename1B As New System.IO.FileStream("main\CDSP\3sSettingsServer.CDSP", IO.FileMode.Open)
+            Dim Filename1B As New System.IO.FileStream("main\CDSP\3sSettingsServer.CDSP", IO.FileMode.Open, IO.FileAccess.Read)
             Dim reader1B As New System.IO.StreamReader(Filename1B)
 
             If reader1B.ReadLine() = "Internet: On" Then
@@ -393,7 +393,7 @@ Partial Public Class CDSP
                 Exit Sub
             End If
 
-            Dim Filename2B As New System.IO.FileStream("main\CDSP\3sSettingsMaps.CDSP", IO.FileMode.Open)
+            Dim Filename2B As New System.IO.FileStream("main\CDSP\3sSettingsMaps.CDSP", IO.FileMode.Open, IO.FileAccess.Read)
             Dim reader2B As New System.IO.StreamReader(Filename2B)
 
             If AddOrLoad3.Checked = True Then
@@ -418,7 +418,7 @@ Partial Public Class CDSP
                 Exit Sub
             End If
 
-            Dim Filename1C As New System.IO.FileStream("main\CDSP\4sSettingsServer.CDSP", IO.FileMode.Open)
+            Dim Filename1C As New System.IO.FileStream("main\CDSP\4sSettingsServer.CDSP", IO.FileMode.Open, IO.FileAccess.Read)
             Dim reader1C As New System.IO.StreamReader(Filename1C)
 
             If reader1C.ReadLine() = "Internet: On" Then
@@ -514,7 +514,7 @@ Partial Public Class CDSP
                 Exit Sub
             End If
 
-            Dim Filename2C As New System.IO.FileStream("main\CDSP\4sSettingsMaps.CDSP", IO.FileMode.Open)
+            Dim Filename2C As New System.IO.FileStream("main\CDSP\4sSettingsMaps.CDSP", IO.FileMode.Open, IO.FileAccess.Read)
             Dim reader2C As New System.IO.StreamReader(Filename2C)
 
             If AddOrLoad3.Checked = True Then
@@ -540,7 +540,7 @@ Partial Public Class CDSP
                 Exit Sub
             End If
 
-            Dim Filename1D As New System.IO.FileStream("main\CDSP\5sSettingsServer.CDSP", IO.FileMode.Open)
+            Dim Filename1D As New System.IO.FileStream("main\CDSP\5sSettingsServer.CDSP", IO.FileMode.Open, IO.FileAccess.Read)
             Dim reader1D As New System.IO.StreamReader(Filename1D)
 
             If reader1D.ReadLine() = "Internet: On" Then
@@ -636,7 +636,7 @@ Partial Public Class CDSP
                 Exit Sub
             End If
 
-            Dim Filename2D As New System.IO.FileStream("main\CDSP\5sSettingsMaps.CDSP", IO.FileMode.Open)
+            Dim Filename2D As New System.IO.FileStream("main\CDSP\5sSettingsMaps.CDSP", IO.FileMode.Open, IO.FileAccess.Read)
             Dim reader2D As New System.IO.StreamReader(Filename2D)
 
             If AddOrLoad3.Checked = True Then

@@ -31,7 +31,7 @@ Partial Public Class CDSP
             End If
             Dim LoadFile1 As FileStream
             Dim ReadStream1 As StreamReader
-            LoadFile1 = New FileStream("main\CDSP\1sSettingsServer.CDSP", FileMode.Open)
+            LoadFile1 = New FileStream("main\CDSP\1sSettingsServer.CDSP", FileMode.Open, FileAccess.Read)
             ReadStream1 = New StreamReader(LoadFile1)
             With ReadStream1
                 ' Only the exact text "Internet: On" selects Internet. Any other text, or no line
@@ -125,7 +125,7 @@ Partial Public Class CDSP
             End If
             Dim LoadFile2 As FileStream
             Dim ReadStream2 As StreamReader
-            LoadFile2 = New FileStream("main\CDSP\1sSettingsMaps.CDSP", FileMode.Open)
+            LoadFile2 = New FileStream("main\CDSP\1sSettingsMaps.CDSP", FileMode.Open, FileAccess.Read)
             ReadStream2 = New StreamReader(LoadFile2)
             ' In add mode, loading the same profile twice lists its maps twice, because nothing
             ' checks for entries already present.
@@ -151,7 +151,7 @@ Partial Public Class CDSP
             End If
             Dim LoadFile1 As FileStream
             Dim ReadStream1 As StreamReader
-            LoadFile1 = New FileStream("main\CDSP\2sSettingsServer.CDSP", FileMode.Open)
+            LoadFile1 = New FileStream("main\CDSP\2sSettingsServer.CDSP", FileMode.Open, FileAccess.Read)
             ReadStream1 = New StreamReader(LoadFile1)
             With ReadStream1
                 ' Same positional reads as profile 1; keep the order identical across all five
@@ -236,7 +236,7 @@ Partial Public Class CDSP
             End If
             Dim LoadFile2 As FileStream
             Dim ReadStream2 As StreamReader
-            LoadFile2 = New FileStream("main\CDSP\2sSettingsMaps.CDSP", FileMode.Open)
+            LoadFile2 = New FileStream("main\CDSP\2sSettingsMaps.CDSP", FileMode.Open, FileAccess.Read)
             ReadStream2 = New StreamReader(LoadFile2)
             ' Checked appends to the current list; unchecked clears it first.
             If AddOrLoad4.Checked = True Then
@@ -259,7 +259,7 @@ Partial Public Class CDSP
             End If
             Dim LoadFile1 As FileStream
             Dim ReadStream1 As StreamReader
-            LoadFile1 = New FileStream("main\CDSP\3sSettingsServer.CDSP", FileMode.Open)
+            LoadFile1 = New FileStream("main\CDSP\3sSettingsServer.CDSP", FileMode.Open, FileAccess.Read)
             ReadStream1 = New StreamReader(LoadFile1)
             With ReadStream1
                 ' Same positional reads as profile 1; keep the order identical across all five
@@ -344,7 +344,7 @@ Partial Public Class CDSP
             End If
             Dim LoadFile2 As FileStream
             Dim ReadStream2 As StreamReader
-            LoadFile2 = New FileStream("main\CDSP\3sSettingsMaps.CDSP", FileMode.Open)
+            LoadFile2 = New FileStream("main\CDSP\3sSettingsMaps.CDSP", FileMode.Open, FileAccess.Read)
             ReadStream2 = New StreamReader(LoadFile2)
             ' Checked appends to the current list; unchecked clears it first.
             If AddOrLoad4.Checked = True Then
@@ -367,7 +367,7 @@ Partial Public Class CDSP
             End If
             Dim LoadFile1 As FileStream
             Dim ReadStream1 As StreamReader
-            LoadFile1 = New FileStream("main\CDSP\4sSettingsServer.CDSP", FileMode.Open)
+            LoadFile1 = New FileStream("main\CDSP\4sSettingsServer.CDSP", FileMode.Open, FileAccess.Read)
             ReadStream1 = New StreamReader(LoadFile1)
             With ReadStream1
                 ' Same positional reads as profile 1; keep the order identical across all five
@@ -452,7 +452,7 @@ Partial Public Class CDSP
             End If
             Dim LoadFile2 As FileStream
             Dim ReadStream2 As StreamReader
-            LoadFile2 = New FileStream("main\CDSP\4sSettingsMaps.CDSP", FileMode.Open)
+            LoadFile2 = New FileStream("main\CDSP\4sSettingsMaps.CDSP", FileMode.Open, FileAccess.Read)
             ReadStream2 = New StreamReader(LoadFile2)
             ' Checked appends to the current list; unchecked clears it first.
             If AddOrLoad4.Checked = True Then
@@ -475,7 +475,7 @@ Partial Public Class CDSP
             End If
             Dim LoadFile1 As FileStream
             Dim ReadStream1 As StreamReader
-            LoadFile1 = New FileStream("main\CDSP\5sSettingsServer.CDSP", FileMode.Open)
+            LoadFile1 = New FileStream("main\CDSP\5sSettingsServer.CDSP", FileMode.Open, FileAccess.Read)
             ReadStream1 = New StreamReader(LoadFile1)
             With ReadStream1
                 ' Same positional reads as profile 1; keep the order identical across all five
@@ -559,7 +559,7 @@ Partial Public Class CDSP
             End If
             Dim LoadFile2 As FileStream
             Dim ReadStream2 As StreamReader
-            LoadFile2 = New FileStream("main\CDSP\5sSettingsMaps.CDSP", FileMode.Open)
+            LoadFile2 = New FileStream("main\CDSP\5sSettingsMaps.CDSP", FileMode.Open, FileAccess.Read)
             ReadStream2 = New StreamReader(LoadFile2)
             ' Checked appends to the current list; unchecked clears it first.
             If AddOrLoad4.Checked = True Then

@@ -34,7 +34,15 @@ Public Class LoadTests
             maps.Items.Add("mp_old")
             Find(Of ComboBox)(form, "LoadSettings" & tab).Text = "Server " & saved
 
-            Assert.Null(Click(form, "Load" & tab))
+            ' Load only reads, so it reads a setup that not even root may write to.
+            SetImmutable(saved, True)
+            Dim message As String
+            Try
+                message = Click(form, "Load" & tab)
+            Finally
+                SetImmutable(saved, False)
+            End Try
+            Assert.Null(message)
             Assert.Equal(savedTexts, Texts.Select(Function(name) Find(Of Control)(form, name & tab).Text))
             Assert.Equal(savedRadios, Radios.Select(Function(name) Find(Of RadioButton)(form, name & tab).Checked))
             Assert.Equal({"mp_toujane", "mp_carentan"}, maps.Items.Cast(Of String)())
@@ -42,6 +50,15 @@ Public Class LoadTests
             Find(Of CheckBox)(form, "AddOrLoad" & tab).Checked = True
             Click(form, "Load" & tab)
             Assert.Equal({"mp_toujane", "mp_carentan", "mp_toujane", "mp_carentan"}, maps.Items.Cast(Of String)())
+        End Using
+    End Sub
+
+    ''' <summary>Sets or clears the immutable attribute of a saved setup's two settings files.</summary>
+    Private Shared Sub SetImmutable(ByVal saved As Integer, ByVal immutable As Boolean)
+        Dim files As String = " main/CDSP/" & saved & "sSettingsServer.CDSP main/CDSP/" & saved & "sSettingsMaps.CDSP"
+        Using chattr As Process = Process.Start(New ProcessStartInfo("chattr", If(immutable, "+i", "-i") & files) With {.UseShellExecute = False})
+            chattr.WaitForExit()
+            Assert.Equal(0, chattr.ExitCode)
         End Using
     End Sub
 
