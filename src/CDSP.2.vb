@@ -100,7 +100,7 @@ Partial Public Class CDSP
         ' it to the log on each restart.
         DedServer1batWriter.WriteLine("echo. |time |find ""current"" >> dedserver1.log")
         DedServer1batWriter.WriteLine("echo Server restarting.")
-        DedServer1batWriter.WriteLine("echo |time |find ""current""")
+        DedServer1batWriter.WriteLine("echo. |time |find ""current""")
         DedServer1batWriter.WriteLine("echo.")
         DedServer1batWriter.WriteLine("GOTO LOOP")
         DedServer1batWriter.Flush()

@@ -76,7 +76,7 @@ Partial Public Class CDSP
         ' the line with the current time, which is appended to the log.
         sw1.WriteLine("echo. |time |find ""current"" >> dedserver2.log")
         sw1.WriteLine("echo Server restarting.")
-        sw1.WriteLine("echo |time |find ""current""")
+        sw1.WriteLine("echo. |time |find ""current""")
         sw1.WriteLine("echo.")
         sw1.WriteLine("GOTO LOOP")
 

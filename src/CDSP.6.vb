@@ -65,7 +65,7 @@ Partial Public Class CDSP
         ' The "current" line is appended to dedserver3.log.
         batf.WriteLine("echo. |time |find ""current"" >> dedserver3.log")
         batf.WriteLine("echo Server restarting.")
-        batf.WriteLine("echo |time |find ""current""")
+        batf.WriteLine("echo. |time |find ""current""")
         batf.WriteLine("echo.")
         batf.WriteLine("GOTO LOOP")
         batf.Flush()

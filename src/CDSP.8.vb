@@ -76,7 +76,7 @@ Partial Public Class CDSP
             ' dedserver4.log.
             sw3.WriteLine("echo. |time |find " & Chr(34) & "current" & Chr(34) & " >> dedserver4.log")
             sw3.WriteLine("echo Server restarting.")
-            sw3.WriteLine("echo |time |find " & Chr(34) & "current" & Chr(34))
+            sw3.WriteLine("echo. |time |find " & Chr(34) & "current" & Chr(34))
             sw3.WriteLine("echo.")
             sw3.WriteLine("GOTO LOOP")
             sw3.Flush() 'When writing is finished, clean up with flush and close

@@ -63,7 +63,7 @@ Partial Public Class CDSP
         ' dedserver5.log each time the server exits.
         w.WriteLine("echo. |time |find " & Chr(34) & "current" & Chr(34) & " >> dedserver5.log")
         w.WriteLine("echo Server restarting.")
-        w.WriteLine("echo |time |find " & Chr(34) & "current" & Chr(34))
+        w.WriteLine("echo. |time |find " & Chr(34) & "current" & Chr(34))
         w.WriteLine("echo.")
         w.WriteLine("GOTO LOOP")
         'Flush and close the streamwriter and the file.

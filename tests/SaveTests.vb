@@ -21,7 +21,7 @@ Public Class SaveTests
                 "echo To shut down server, close this window and then type 'quit' into the server window.", "echo.",
                 "echo All crash/close times are logged in:", "echo dedserver" & tab & ".Log", "echo.", ":Loop",
                 "CoD2MP_s.exe +dedicated 2 +net_ip 127.0.0.1x +net_port 28960 +net_socksport 20710 +exec DedServer" & tab & "s.cfg",
-                "echo. |time |find ""current"" >> dedserver" & tab & ".log", "echo Server restarting.", "echo |time |find ""current""",
+                "echo. |time |find ""current"" >> dedserver" & tab & ".log", "echo Server restarting.", "echo. |time |find ""current""",
                 "echo.", "GOTO LOOP"}, File.ReadAllLines("DedServer" & tab & ".bat"))
             Assert.Equal({"sv_maxclients ""16""", "scr_dm_scorelimit ""50""", "scr_tdm_scorelimit ""100""", "scr_ctf_scorelimit ""5""",
                 "scr_hq_scorelimit ""300""", "scr_sd_scorelimit ""10""", "sv_allowdownload 1", "scr_teambalance 0", "sv_cheats 1",
