@@ -53,15 +53,6 @@ Public Class LoadTests
         End Using
     End Sub
 
-    ''' <summary>Sets or clears the immutable attribute of a saved setup's two settings files.</summary>
-    Private Shared Sub SetImmutable(ByVal saved As Integer, ByVal immutable As Boolean)
-        Dim files As String = " main/CDSP/" & saved & "sSettingsServer.CDSP main/CDSP/" & saved & "sSettingsMaps.CDSP"
-        Using chattr As Process = Process.Start(New ProcessStartInfo("chattr", If(immutable, "+i", "-i") & files) With {.UseShellExecute = False})
-            chattr.WaitForExit()
-            Assert.Equal(0, chattr.ExitCode)
-        End Using
-    End Sub
-
     <Theory>
     <InlineData(1)> <InlineData(2)> <InlineData(3)> <InlineData(4)> <InlineData(5)>
     Sub LoadWithANameOutsideTheListChangesNothing(ByVal tab As Integer)
@@ -73,6 +64,15 @@ Public Class LoadTests
             Assert.Equal("127.0.0.1&x", Find(Of TextBox)(form, "IpNumber" & tab).Text)
             Assert.True(Find(Of RadioButton)(form, "Internet" & tab).Checked)
             Assert.Equal({"mp_toujane", "mp_carentan"}, Find(Of ListBox)(form, "MapList" & tab).Items.Cast(Of String)())
+        End Using
+    End Sub
+
+    ''' <summary>Sets or clears the immutable attribute of a saved setup's two settings files.</summary>
+    Private Shared Sub SetImmutable(ByVal saved As Integer, ByVal immutable As Boolean)
+        Dim files As String = " main/CDSP/" & saved & "sSettingsServer.CDSP main/CDSP/" & saved & "sSettingsMaps.CDSP"
+        Using chattr As Process = Process.Start(New ProcessStartInfo("chattr", If(immutable, "+i", "-i") & files) With {.UseShellExecute = False})
+            chattr.WaitForExit()
+            Assert.Equal(0, chattr.ExitCode)
         End Using
     End Sub
 End Class
