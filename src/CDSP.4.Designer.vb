@@ -1,4 +1,0 @@
-Partial Class CDSP
-    Inherits System.Windows.Forms.Form
-
-End Class
