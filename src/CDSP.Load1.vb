@@ -560,7 +560,7 @@ Partial Public Class CDSP
         End If
     End Sub
 
-    Private Sub RadioButton126_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Internet2.CheckedChanged
+    Private Sub Internet2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Internet2.CheckedChanged
 
     End Sub
 End Class

@@ -575,8 +575,4 @@ Partial Public Class CDSP
     End Sub
 
 #End Region
-
-    Private Sub AddMap1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-
-    End Sub
 End Class

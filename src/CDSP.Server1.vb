@@ -2,12 +2,12 @@ Imports System.io
 Partial Public Class CDSP
     Inherits System.Windows.Forms.Form
 
-    Private Sub Button39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddMap1.Click
+    Private Sub AddMap1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddMap1.Click
         ' ChooseMap1.Text is added as typed, even when empty or already in the list.
         MapList1.Items.Add(ChooseMap1.Text)
     End Sub
 
-    Private Sub Button30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveMap1.Click
+    Private Sub RemoveMap1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveMap1.Click
         ' Remove deletes the first item equal to the selection. With duplicate map names, that may
         ' be an earlier entry rather than the highlighted one.
         MapList1.Items.Remove(MapList1.SelectedItem)
