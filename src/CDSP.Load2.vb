@@ -44,11 +44,11 @@ Partial Public Class CDSP
             End If
 
             'Variables
-            Dim MyDirectoryInfo2 As FileStream = New FileStream("main\CDSP\1sSettingsServer.CDSP", FileMode.Open, FileAccess.Read)
+            Dim MyFileStream2 As FileStream = New FileStream("main\CDSP\1sSettingsServer.CDSP", FileMode.Open, FileAccess.Read)
             ' The reader detects a byte order mark and otherwise decodes as UTF-8. Closing it also
             ' closes the FileStream beneath it, so the FileStream.Close that follows has no
             ' further effect.
-            Dim MyStreamReader2 As StreamReader = New StreamReader(MyDirectoryInfo2)
+            Dim MyStreamReader2 As StreamReader = New StreamReader(MyFileStream2)
 
             With MyStreamReader2
                 'Connection - Restore
@@ -132,7 +132,7 @@ Partial Public Class CDSP
             End With
 
             'End
-            MyStreamReader2.Close() : MyDirectoryInfo2.Close()
+            MyStreamReader2.Close() : MyFileStream2.Close()
 
             'File Existence Check
             If IO.File.Exists("main\CDSP\1sSettingsMaps.CDSP") Then
@@ -143,10 +143,10 @@ Partial Public Class CDSP
             End If
 
             'Variables
-            Dim MyDirectoryInfo3 As FileStream = New FileStream("main\CDSP\1sSettingsMaps.CDSP", FileMode.Open, FileAccess.Read)
+            Dim MyFileStream3 As FileStream = New FileStream("main\CDSP\1sSettingsMaps.CDSP", FileMode.Open, FileAccess.Read)
             ' The maps file has no header and no fixed length; every line is taken as one map
             ' name.
-            Dim MyStreamReader3 As StreamReader = New StreamReader(MyDirectoryInfo3)
+            Dim MyStreamReader3 As StreamReader = New StreamReader(MyFileStream3)
 
             With MyStreamReader3
                 ' When AddOrLoad2 is checked the saved maps are appended to what is already
@@ -168,7 +168,7 @@ Partial Public Class CDSP
             End With
 
             'End
-            MyStreamReader3.Close() : MyDirectoryInfo3.Close()
+            MyStreamReader3.Close() : MyFileStream3.Close()
 
         End If
 
@@ -185,8 +185,8 @@ Partial Public Class CDSP
             End If
 
             'Variables
-            Dim MyDirectoryInfo4 As FileStream = New FileStream("main\CDSP\2sSettingsServer.CDSP", FileMode.Open, FileAccess.Read)
-            Dim MyStreamReader4 As StreamReader = New StreamReader(MyDirectoryInfo4)
+            Dim MyFileStream4 As FileStream = New FileStream("main\CDSP\2sSettingsServer.CDSP", FileMode.Open, FileAccess.Read)
+            Dim MyStreamReader4 As StreamReader = New StreamReader(MyFileStream4)
 
             With MyStreamReader4
                 'Connection - Restore
@@ -265,7 +265,7 @@ Partial Public Class CDSP
             End With
 
             'End
-            MyStreamReader4.Close() : MyDirectoryInfo4.Close()
+            MyStreamReader4.Close() : MyFileStream4.Close()
 
             'File Existence Check
             If IO.File.Exists("main\CDSP\2sSettingsMaps.CDSP") Then
@@ -276,8 +276,8 @@ Partial Public Class CDSP
             End If
 
             'Variables
-            Dim MyDirectoryInfo5 As FileStream = New FileStream("main\CDSP\2sSettingsMaps.CDSP", FileMode.Open, FileAccess.Read)
-            Dim MyStreamReader5 As StreamReader = New StreamReader(MyDirectoryInfo5)
+            Dim MyFileStream5 As FileStream = New FileStream("main\CDSP\2sSettingsMaps.CDSP", FileMode.Open, FileAccess.Read)
+            Dim MyStreamReader5 As StreamReader = New StreamReader(MyFileStream5)
 
             With MyStreamReader5
                 If AddOrLoad2.Checked = True Then
@@ -291,7 +291,7 @@ Partial Public Class CDSP
             End With
 
             'End
-            MyStreamReader5.Close() : MyDirectoryInfo5.Close()
+            MyStreamReader5.Close() : MyFileStream5.Close()
 
         End If
 
@@ -308,8 +308,8 @@ Partial Public Class CDSP
             End If
 
             'Variables
-            Dim MyDirectoryInfo6 As FileStream = New FileStream("main\CDSP\3sSettingsServer.CDSP", FileMode.Open, FileAccess.Read)
-            Dim MyStreamReader6 As StreamReader = New StreamReader(MyDirectoryInfo6)
+            Dim MyFileStream6 As FileStream = New FileStream("main\CDSP\3sSettingsServer.CDSP", FileMode.Open, FileAccess.Read)
+            Dim MyStreamReader6 As StreamReader = New StreamReader(MyFileStream6)
 
             With MyStreamReader6
                 'Connection - Restore
@@ -388,7 +388,7 @@ Partial Public Class CDSP
             End With
 
             'End
-            MyStreamReader6.Close() : MyDirectoryInfo6.Close()
+            MyStreamReader6.Close() : MyFileStream6.Close()
 
             'File Existence Check
             If IO.File.Exists("main\CDSP\3sSettingsMaps.CDSP") Then
@@ -399,8 +399,8 @@ Partial Public Class CDSP
             End If
 
             'Variables
-            Dim MyDirectoryInfo7 As FileStream = New FileStream("main\CDSP\3sSettingsMaps.CDSP", FileMode.Open, FileAccess.Read)
-            Dim MyStreamReader7 As StreamReader = New StreamReader(MyDirectoryInfo7)
+            Dim MyFileStream7 As FileStream = New FileStream("main\CDSP\3sSettingsMaps.CDSP", FileMode.Open, FileAccess.Read)
+            Dim MyStreamReader7 As StreamReader = New StreamReader(MyFileStream7)
 
             With MyStreamReader7
                 If AddOrLoad2.Checked = True Then
@@ -414,7 +414,7 @@ Partial Public Class CDSP
             End With
 
             'End
-            MyStreamReader7.Close() : MyDirectoryInfo7.Close()
+            MyStreamReader7.Close() : MyFileStream7.Close()
 
         End If
 
@@ -431,8 +431,8 @@ Partial Public Class CDSP
             End If
 
             'Variables
-            Dim MyDirectoryInfo8 As FileStream = New FileStream("main\CDSP\4sSettingsServer.CDSP", FileMode.Open, FileAccess.Read)
-            Dim MyStreamReader8 As StreamReader = New StreamReader(MyDirectoryInfo8)
+            Dim MyFileStream8 As FileStream = New FileStream("main\CDSP\4sSettingsServer.CDSP", FileMode.Open, FileAccess.Read)
+            Dim MyStreamReader8 As StreamReader = New StreamReader(MyFileStream8)
 
             With MyStreamReader8
                 'Connection - Restore
@@ -511,7 +511,7 @@ Partial Public Class CDSP
             End With
 
             'End
-            MyStreamReader8.Close() : MyDirectoryInfo8.Close()
+            MyStreamReader8.Close() : MyFileStream8.Close()
 
             'File Existence Check
             If IO.File.Exists("main\CDSP\4sSettingsMaps.CDSP") Then
@@ -522,8 +522,8 @@ Partial Public Class CDSP
             End If
 
             'Variables
-            Dim MyDirectoryInfo9 As FileStream = New FileStream("main\CDSP\4sSettingsMaps.CDSP", FileMode.Open, FileAccess.Read)
-            Dim MyStreamReader9 As StreamReader = New StreamReader(MyDirectoryInfo9)
+            Dim MyFileStream9 As FileStream = New FileStream("main\CDSP\4sSettingsMaps.CDSP", FileMode.Open, FileAccess.Read)
+            Dim MyStreamReader9 As StreamReader = New StreamReader(MyFileStream9)
 
             With MyStreamReader9
                 If AddOrLoad2.Checked = True Then
@@ -537,7 +537,7 @@ Partial Public Class CDSP
             End With
 
             'End
-            MyStreamReader9.Close() : MyDirectoryInfo9.Close()
+            MyStreamReader9.Close() : MyFileStream9.Close()
 
         End If
 
@@ -554,8 +554,8 @@ Partial Public Class CDSP
             End If
 
             'Variables
-            Dim MyDirectoryInfo10 As FileStream = New FileStream("main\CDSP\5sSettingsServer.CDSP", FileMode.Open, FileAccess.Read)
-            Dim MyStreamReader10 As StreamReader = New StreamReader(MyDirectoryInfo10)
+            Dim MyFileStream10 As FileStream = New FileStream("main\CDSP\5sSettingsServer.CDSP", FileMode.Open, FileAccess.Read)
+            Dim MyStreamReader10 As StreamReader = New StreamReader(MyFileStream10)
 
             With MyStreamReader10
                 'Connection - Restore
@@ -634,7 +634,7 @@ Partial Public Class CDSP
             End With
 
             'End
-            MyStreamReader10.Close() : MyDirectoryInfo10.Close()
+            MyStreamReader10.Close() : MyFileStream10.Close()
 
             'File Existence Check
             If IO.File.Exists("main\CDSP\5sSettingsMaps.CDSP") Then
@@ -645,8 +645,8 @@ Partial Public Class CDSP
             End If
 
             'Variables
-            Dim MyDirectoryInfo11 As FileStream = New FileStream("main\CDSP\5sSettingsMaps.CDSP", FileMode.Open, FileAccess.Read)
-            Dim MyStreamReader11 As StreamReader = New StreamReader(MyDirectoryInfo11)
+            Dim MyFileStream11 As FileStream = New FileStream("main\CDSP\5sSettingsMaps.CDSP", FileMode.Open, FileAccess.Read)
+            Dim MyStreamReader11 As StreamReader = New StreamReader(MyFileStream11)
 
             With MyStreamReader11
                 If AddOrLoad2.Checked = True Then
@@ -660,7 +660,7 @@ Partial Public Class CDSP
             End With
 
             'End
-            MyStreamReader11.Close() : MyDirectoryInfo11.Close()
+            MyStreamReader11.Close() : MyFileStream11.Close()
 
         End If
 

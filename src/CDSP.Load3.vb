@@ -25,8 +25,8 @@ Partial Public Class CDSP
 
             ' The path is relative, so it is resolved against the process's current directory, not
             ' the folder the program runs from.
-            Dim Filename1 As New System.IO.FileStream("main\CDSP\1sSettingsServer.CDSP", IO.FileMode.Open, IO.FileAccess.Read)
-            Dim reader1 As New System.IO.StreamReader(Filename1)
+            Dim Stream1 As New System.IO.FileStream("main\CDSP\1sSettingsServer.CDSP", IO.FileMode.Open, IO.FileAccess.Read)
+            Dim reader1 As New System.IO.StreamReader(Stream1)
 
             ' The network mode is the first line of the file and must read exactly "Internet: On".
             ' Any other text, or an empty file, selects LAN. At end of file ReadLine returns
@@ -127,7 +127,7 @@ Partial Public Class CDSP
             ' Both server-file handles are closed here, before the map file is checked. An early
             ' exit at the map-file check therefore leaves no server file open.
             reader1.Close()
-            Filename1.Close()
+            Stream1.Close()
             '################################
 
             If System.IO.File.Exists("main\CDSP\1sSettingsMaps.CDSP") Then
@@ -140,8 +140,8 @@ Partial Public Class CDSP
 
             ' The map file is opened only after the server file is closed, so only one preset file
             ' is open at a time.
-            Dim Filename2 As New System.IO.FileStream("main\CDSP\1sSettingsMaps.CDSP", IO.FileMode.Open, IO.FileAccess.Read)
-            Dim reader2 As New System.IO.StreamReader(Filename2)
+            Dim Stream2 As New System.IO.FileStream("main\CDSP\1sSettingsMaps.CDSP", IO.FileMode.Open, IO.FileAccess.Read)
+            Dim reader2 As New System.IO.StreamReader(Stream2)
 
             ' When AddOrLoad3 is ticked, the preset's maps are appended to the current list.
             ' Otherwise the list is replaced. Appending does not remove duplicates, so loading the
@@ -159,7 +159,7 @@ Partial Public Class CDSP
             Loop
 
             reader2.Close()
-            Filename2.Close()
+            Stream2.Close()
             '################################
         End If
 
@@ -174,8 +174,8 @@ Partial Public Class CDSP
 
             ' This branch reads the same 24-line layout as the first branch and differs only in
             ' the "2" in the file names.
-            Dim Filename1A As New System.IO.FileStream("main\CDSP\2sSettingsServer.CDSP", IO.FileMode.Open, IO.FileAccess.Read)
-            Dim reader1A As New System.IO.StreamReader(Filename1A)
+            Dim Stream1A As New System.IO.FileStream("main\CDSP\2sSettingsServer.CDSP", IO.FileMode.Open, IO.FileAccess.Read)
+            Dim reader1A As New System.IO.StreamReader(Stream1A)
 
             If reader1A.ReadLine() = "Internet: On" Then
                 Internet3.Checked = True
@@ -261,7 +261,7 @@ Partial Public Class CDSP
             End With
 
             reader1A.Close()
-            Filename1A.Close()
+            Stream1A.Close()
             '################################
 
             If System.IO.File.Exists("main\CDSP\2sSettingsMaps.CDSP") Then
@@ -270,8 +270,8 @@ Partial Public Class CDSP
                 Exit Sub
             End If
 
-            Dim Filename2A As New System.IO.FileStream("main\CDSP\2sSettingsMaps.CDSP", IO.FileMode.Open, IO.FileAccess.Read)
-            Dim reader2A As New System.IO.StreamReader(Filename2A)
+            Dim Stream2A As New System.IO.FileStream("main\CDSP\2sSettingsMaps.CDSP", IO.FileMode.Open, IO.FileAccess.Read)
+            Dim reader2A As New System.IO.StreamReader(Stream2A)
 
             ' This follows the same add-or-replace rule as the first preset, and the check runs
             ' after the server fields are already filled.
@@ -285,7 +285,7 @@ Partial Public Class CDSP
             Loop
 
             reader2A.Close()
-            Filename2A.Close()
+            Stream2A.Close()
             '################################
         End If
 
@@ -297,8 +297,8 @@ Partial Public Class CDSP
                 Exit Sub
             End If
 
-            Dim Filename1B As New System.IO.FileStream("main\CDSP\3sSettingsServer.CDSP", IO.FileMode.Open, IO.FileAccess.Read)
-            Dim reader1B As New System.IO.StreamReader(Filename1B)
+            Dim Stream1B As New System.IO.FileStream("main\CDSP\3sSettingsServer.CDSP", IO.FileMode.Open, IO.FileAccess.Read)
+            Dim reader1B As New System.IO.StreamReader(Stream1B)
 
             If reader1B.ReadLine() = "Internet: On" Then
                 Internet3.Checked = True
@@ -384,7 +384,7 @@ Partial Public Class CDSP
             End With
 
             reader1B.Close()
-            Filename1B.Close()
+            Stream1B.Close()
             '################################
 
             If System.IO.File.Exists("main\CDSP\3sSettingsMaps.CDSP") Then
@@ -393,8 +393,8 @@ Partial Public Class CDSP
                 Exit Sub
             End If
 
-            Dim Filename2B As New System.IO.FileStream("main\CDSP\3sSettingsMaps.CDSP", IO.FileMode.Open, IO.FileAccess.Read)
-            Dim reader2B As New System.IO.StreamReader(Filename2B)
+            Dim Stream2B As New System.IO.FileStream("main\CDSP\3sSettingsMaps.CDSP", IO.FileMode.Open, IO.FileAccess.Read)
+            Dim reader2B As New System.IO.StreamReader(Stream2B)
 
             If AddOrLoad3.Checked = True Then
             Else
@@ -406,7 +406,7 @@ Partial Public Class CDSP
             Loop
 
             reader2B.Close()
-            Filename2B.Close()
+            Stream2B.Close()
             '################################
         End If
 
@@ -418,8 +418,8 @@ Partial Public Class CDSP
                 Exit Sub
             End If
 
-            Dim Filename1C As New System.IO.FileStream("main\CDSP\4sSettingsServer.CDSP", IO.FileMode.Open, IO.FileAccess.Read)
-            Dim reader1C As New System.IO.StreamReader(Filename1C)
+            Dim Stream1C As New System.IO.FileStream("main\CDSP\4sSettingsServer.CDSP", IO.FileMode.Open, IO.FileAccess.Read)
+            Dim reader1C As New System.IO.StreamReader(Stream1C)
 
             If reader1C.ReadLine() = "Internet: On" Then
                 Internet3.Checked = True
@@ -505,7 +505,7 @@ Partial Public Class CDSP
             End With
 
             reader1C.Close()
-            Filename1C.Close()
+            Stream1C.Close()
             '################################
 
             If System.IO.File.Exists("main\CDSP\4sSettingsMaps.CDSP") Then
@@ -514,8 +514,8 @@ Partial Public Class CDSP
                 Exit Sub
             End If
 
-            Dim Filename2C As New System.IO.FileStream("main\CDSP\4sSettingsMaps.CDSP", IO.FileMode.Open, IO.FileAccess.Read)
-            Dim reader2C As New System.IO.StreamReader(Filename2C)
+            Dim Stream2C As New System.IO.FileStream("main\CDSP\4sSettingsMaps.CDSP", IO.FileMode.Open, IO.FileAccess.Read)
+            Dim reader2C As New System.IO.StreamReader(Stream2C)
 
             If AddOrLoad3.Checked = True Then
             Else
@@ -527,7 +527,7 @@ Partial Public Class CDSP
             Loop
 
             reader2C.Close()
-            Filename2C.Close()
+            Stream2C.Close()
             '################################
         End If
 
@@ -540,8 +540,8 @@ Partial Public Class CDSP
                 Exit Sub
             End If
 
-            Dim Filename1D As New System.IO.FileStream("main\CDSP\5sSettingsServer.CDSP", IO.FileMode.Open, IO.FileAccess.Read)
-            Dim reader1D As New System.IO.StreamReader(Filename1D)
+            Dim Stream1D As New System.IO.FileStream("main\CDSP\5sSettingsServer.CDSP", IO.FileMode.Open, IO.FileAccess.Read)
+            Dim reader1D As New System.IO.StreamReader(Stream1D)
 
             If reader1D.ReadLine() = "Internet: On" Then
                 Internet3.Checked = True
@@ -627,7 +627,7 @@ Partial Public Class CDSP
             End With
 
             reader1D.Close()
-            Filename1D.Close()
+            Stream1D.Close()
             '################################
 
             If System.IO.File.Exists("main\CDSP\5sSettingsMaps.CDSP") Then
@@ -636,8 +636,8 @@ Partial Public Class CDSP
                 Exit Sub
             End If
 
-            Dim Filename2D As New System.IO.FileStream("main\CDSP\5sSettingsMaps.CDSP", IO.FileMode.Open, IO.FileAccess.Read)
-            Dim reader2D As New System.IO.StreamReader(Filename2D)
+            Dim Stream2D As New System.IO.FileStream("main\CDSP\5sSettingsMaps.CDSP", IO.FileMode.Open, IO.FileAccess.Read)
+            Dim reader2D As New System.IO.StreamReader(Stream2D)
 
             If AddOrLoad3.Checked = True Then
             Else
@@ -649,7 +649,7 @@ Partial Public Class CDSP
             Loop
 
             reader2D.Close()
-            Filename2D.Close()
+            Stream2D.Close()
             '################################
         End If
     End Sub

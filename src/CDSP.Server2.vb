@@ -152,11 +152,11 @@ Partial Public Class CDSP
         sw3.WriteLine("sv_hostname " & Chr(34) & ServerName2.Text & Chr(34))
         sw3.WriteLine("g_gametype " & Chr(34) & MapType2.Text & Chr(34))
         Dim maps2 As String = "sv_maprotation"
-        Dim mapsr2 As String
+        Dim map2 As String
         ' Items are read as strings, which is what AddMap2 adds. Two entries A and B give the line
         ' "... map A map B".
-        For Each mapsr2 In MapList2.Items
-            maps2 = maps2 + " map " + mapsr2
+        For Each map2 In MapList2.Items
+            maps2 = maps2 + " map " + map2
         Next
         sw3.WriteLine(maps2)
         ' The last map in the list is the one loaded first.
@@ -249,9 +249,9 @@ Partial Public Class CDSP
         Dim fs2 As New System.IO.FileStream("main\CDSP\2sSettingsMaps.CDSP", IO.FileMode.Truncate)
         Dim sw2 As New System.IO.StreamWriter(fs2)
 
-        Dim maps As Integer
-        For maps = 0 To MapList2.Items.Count - 1
-            sw2.WriteLine(MapList2.Items.Item(maps))
+        Dim i As Integer
+        For i = 0 To MapList2.Items.Count - 1
+            sw2.WriteLine(MapList2.Items.Item(i))
         Next
         sw2.Flush()
         sw2.Close()

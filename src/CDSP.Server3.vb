@@ -134,12 +134,12 @@ Partial Public Class CDSP
         cfgf.WriteLine("rcon_password " + Chr(34) + Rcon3.Text + Chr(34))
         cfgf.WriteLine("sv_hostname " + Chr(34) + ServerName3.Text + Chr(34))
         cfgf.WriteLine("g_gametype " + Chr(34) + MapType3.Text + Chr(34))
-        Dim last As String = "sv_maprotation"
+        Dim rotation As String = "sv_maprotation"
         ' Every item is treated as a String. AddMap3 only adds ChooseMap3.Text, so that holds.
         For Each map3 As String In MapList3.Items
-            last = last + " map " + map3
+            rotation = rotation + " map " + map3
         Next
-        cfgf.WriteLine(last)
+        cfgf.WriteLine(rotation)
         ' The Count check at the top guarantees at least one map, so this index is never -1. For
         ' maps a and b, the lines are "sv_maprotation map a map b" and then "Map b", so the last
         ' listed map loads first.
@@ -229,9 +229,9 @@ Partial Public Class CDSP
         ' config.
         Dim mapsfs As New IO.FileStream("main\CDSP\3sSettingsMaps.CDSP", IO.FileMode.Truncate)
         Dim mapsf As New IO.StreamWriter(mapsfs)
-        Dim m3l As Integer
-        For m3l = 0 To MapList3.Items.Count - 1
-            mapsf.WriteLine(MapList3.Items(m3l))
+        Dim i As Integer
+        For i = 0 To MapList3.Items.Count - 1
+            mapsf.WriteLine(MapList3.Items(i))
         Next
         mapsf.Flush()
         mapsf.Close()
@@ -246,8 +246,8 @@ Partial Public Class CDSP
         End If
         ' Starts the batch file as saved by the last Save3. Options changed since then are not
         ' used until Save3 runs again.
-        Dim myfile3 As New ProcessStartInfo("DedServer3.bat")
-        Process.Start(myfile3)
+        Dim psi As New ProcessStartInfo("DedServer3.bat")
+        Process.Start(psi)
     End Sub
 
     Private Sub AddMap3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddMap3.Click

@@ -147,14 +147,14 @@ Partial Public Class CDSP
             sw2.WriteLine("rcon_password " & Chr(34) & Rcon4.Text & Chr(34))
             sw2.WriteLine("sv_hostname " & Chr(34) & ServerName4.Text & Chr(34))
             sw2.WriteLine("g_gametype " & Chr(34) & MapType4.Text & Chr(34))
-            Dim DisplayText As String
+            Dim rotation As String
             ' Each map becomes a "map <name>" pair in list order. For example, mp_toujane and
             ' mp_carentan give "sv_maprotation map mp_toujane map mp_carentan".
-            DisplayText = "sv_maprotation"
+            rotation = "sv_maprotation"
             For Each item As String In MapList4.Items
-                DisplayText &= " map " & item
+                rotation &= " map " & item
             Next
-            sw2.WriteLine(DisplayText)
+            sw2.WriteLine(rotation)
             ' The server starts on the last map in the list. The empty-list check at the top
             ' guarantees Count - 1 is at least 0 here.
             sw2.WriteLine("Map " & MapList4.Items(MapList4.Items.Count - 1))
@@ -240,11 +240,11 @@ Partial Public Class CDSP
             sw.Close()
             Dim fs2 As System.IO.FileStream = New System.IO.FileStream("main\CDSP\4sSettingsMaps.CDSP", System.IO.FileMode.Truncate) '<-- Truncate empties the existing file so the list does not continue to repeat.
             Dim sw2a As System.IO.StreamWriter = New System.IO.StreamWriter(fs2)
-            Dim X3 As Integer
+            Dim i As Integer
             ' One map per line, in the same order as the rotation written to the config.
-            For X3 = 0 To MapList4.Items.Count - 1
-                sw2a.WriteLine(MapList4.Items(X3))
-            Next X3
+            For i = 0 To MapList4.Items.Count - 1
+                sw2a.WriteLine(MapList4.Items(i))
+            Next i
             sw2a.Flush() 'When writing is finished, clean up with flush and close
             sw2a.Close()
             fs2.Close()
@@ -273,10 +273,10 @@ Partial Public Class CDSP
         End If
         ' The batch file path is relative, so it is found only when the current directory holds
         ' it, matching the check above.
-        Dim ProcessrunP As New System.Diagnostics.ProcessStartInfo("DedServer4.bat") '<-- This runs the batch file
+        Dim psi As New System.Diagnostics.ProcessStartInfo("DedServer4.bat") '<-- This runs the batch file
         ' The process is started and not waited on, so the form stays usable while the server loop
         ' runs.
-        Dim p As System.Diagnostics.Process = System.Diagnostics.Process.Start(ProcessrunP)
+        Dim p As System.Diagnostics.Process = System.Diagnostics.Process.Start(psi)
     End Sub
 
 End Class

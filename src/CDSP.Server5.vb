@@ -272,8 +272,8 @@ Partial Public Class CDSP
         Else
             ' The path is relative, so it resolves against the current directory. The batch file
             ' runs in its own console window.
-            Dim letsgo As New ProcessStartInfo("DedServer5.bat")
-            Process.Start(letsgo)
+            Dim psi As New ProcessStartInfo("DedServer5.bat")
+            Process.Start(psi)
         End If
     End Sub
 
