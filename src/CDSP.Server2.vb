@@ -243,7 +243,7 @@ Partial Public Class CDSP
 
         sw0.Flush()
         sw0.Close()
-        sw0.Close()
+        fs0.Close()
 
         ' One map per line, in list order.
         Dim fs2 As New System.IO.FileStream("main\CDSP\2sSettingsMaps.CDSP", IO.FileMode.Truncate)

@@ -224,7 +224,7 @@ Partial Public Class CDSP
         cdspf.WriteLine(ServerName3.Text)
         cdspf.Flush()
         cdspf.Close()
-        cdspf.Close()
+        cdspfs.Close()
         ' One map per line, in list order, which is the same order as the rotation written to the
         ' config.
         Dim mapsfs As New IO.FileStream("main\CDSP\3sSettingsMaps.CDSP", IO.FileMode.Truncate)

@@ -237,7 +237,7 @@ Partial Public Class CDSP
             sw.WriteLine(ServerName4.Text)
             sw.Flush() 'When writing is finished, clean up with flush and close
             sw.Close()
-            sw.Close()
+            fs.Close()
             Dim fs2 As System.IO.FileStream = New System.IO.FileStream("main\CDSP\4sSettingsMaps.CDSP", System.IO.FileMode.Truncate) '<-- Truncate empties the existing file so the list does not continue to repeat.
             Dim sw2a As System.IO.StreamWriter = New System.IO.StreamWriter(fs2)
             Dim i As Integer
@@ -276,7 +276,7 @@ Partial Public Class CDSP
         Dim psi As New System.Diagnostics.ProcessStartInfo("DedServer4.bat") '<-- This runs the batch file
         ' The process is started and not waited on, so the form stays usable while the server loop
         ' runs.
-        Dim p As System.Diagnostics.Process = System.Diagnostics.Process.Start(psi)
+        System.Diagnostics.Process.Start(psi)
     End Sub
 
 End Class

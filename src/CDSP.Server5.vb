@@ -234,7 +234,7 @@ Partial Public Class CDSP
         'Flush and close the streamwriter and the file.
         W1.Flush()
         W1.Close()
-        W1.Close()
+        F1.Close()
 
         'Create stream for writing
         Dim FMaps As New System.IO.FileStream("main\CDSP\5sSettingsMaps.CDSP", System.IO.FileMode.Truncate)
